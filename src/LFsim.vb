@@ -160,6 +160,7 @@ Public Class LFsim
 
         Dim smooth(maxl), i, j, k, nmax As Integer
         Dim fwindow As Integer = 2
+        Dim raw = lf.Clone()
         nmax = maxl
 
         ' The window holds five classes centred on j. j starts at 3 and stops at nmax - 2, so the
@@ -168,7 +169,7 @@ Public Class LFsim
             k = 0
             For i = j - fwindow To j + fwindow
                 If i > 0 And i <= nmax Then
-                    smooth(j) = smooth(j) + lf(i)
+                    smooth(j) = smooth(j) + raw(i)
                     k = k + 1
                 End If
             Next i

@@ -41,13 +41,13 @@ Public Class LFsimTests
     End Sub
 
     <Fact>
-    Public Sub SmoothAveragesFiveClassesInPlaceAndKeepsTheEnds()
+    Public Sub SmoothAveragesFiveRawClassesAndKeepsTheEnds()
         Using form = Open()
             form.Button1.PerformClick()
             Dim expected = DirectCast(Counts(form).Clone(), Integer())
             Dim n = expected.Length - 1
             For j As Integer = 3 To n - 2
-                expected(j) = Int(Total(expected, j - 2, j + 2) / 5 + 0.5)
+                expected(j) = Int(Total(Counts(form), j - 2, j + 2) / 5 + 0.5)
             Next
             form.Button2.PerformClick()
             Assert.Equal(expected, Counts(form))
