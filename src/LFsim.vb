@@ -362,7 +362,7 @@ Public Class LFsim
         menuItem.Checked = True
     End Sub
 
-    Private Sub borderStyleToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles YellowfinToolStripMenuItem.Click, SkipjackToolStripMenuItem.Click, BigeyeToolStripMenuItem.Click, AlbacoreToolStripMenuItem.Click
+    Private Sub presetToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles YellowfinToolStripMenuItem.Click, SkipjackToolStripMenuItem.Click, BigeyeToolStripMenuItem.Click, AlbacoreToolStripMenuItem.Click
         Dim menuItem = DirectCast(sender, ToolStripMenuItem)
         exclusiveCheck(parameterpresetmenu, menuItem)
         ' Presets are matched on the menu text, so renaming an item means changing its Case here
