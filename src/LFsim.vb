@@ -244,7 +244,7 @@ Public Class LFsim
     End Sub
     Private Sub histo(ByVal lf, ByVal nclasses)
 
-        Dim index, low_length, high_length, maxfreq As Integer
+        Dim index, fish_count, highest_count, last_class As Integer
         Dim xfact, yfact, yscale, value, value1, box_left As Single
         Dim bar_width As Single
         Dim font_size As Integer
@@ -256,34 +256,34 @@ Public Class LFsim
         xfact = screenWidth / 20
         yfact = screenHeight / 10
 
-        low_length = 0
-        high_length = 0
-        maxfreq = 0
+        fish_count = 0
+        highest_count = 0
+        last_class = 0
 
         For index = 1 To nclasses
-            low_length = low_length + lf(index)
-            If (lf(index) > high_length) Then
-                high_length = lf(index)
+            fish_count = fish_count + lf(index)
+            If (lf(index) > highest_count) Then
+                highest_count = lf(index)
             End If
             If lf(index) > 0 Then
-                maxfreq = index
+                last_class = index
             End If
         Next index
 
         ' The first draw after a run stores the last non-empty class here, and later draws reuse
         ' it as the x extent.
         If (smoothtag > 0) Then
-            maxfreq = smoothtag
+            last_class = smoothtag
         Else
-            smoothtag = maxfreq
+            smoothtag = last_class
         End If
 
-        value1 = maxfreq
+        value1 = last_class
         ' Leaves 10% headroom. With the 417-pixel box, xfact is 20.85, and a last class of 100
         ' gives bars about 3.6 pixels wide.
         bar_width = (screenWidth - xfact) / (value1 * 1.1)
 
-        value1 = high_length
+        value1 = highest_count
         yscale = (screenHeight - yfact) / (value1 * 1.1)
 
         'ZERO OUT SCREEN
@@ -299,7 +299,7 @@ Public Class LFsim
                                 gr.FillRectangle(whiteBrush, New Rectangle(0, 0, screenWidth, screenHeight))
                                 gr.DrawRectangle(myPen, New Rectangle(0, 0, screenWidth - 1, screenHeight - 1))
 
-                                For index = 1 To maxfreq
+                                For index = 1 To last_class
                                     If (lf(index) > 0) Then
                                         box_left = index * bar_width - bar_width + xfact 'LEFT CORNER OF BOX
                                         value = CSng(lf(index)) * yscale ' HEIGHT OF BOX
@@ -319,10 +319,10 @@ Public Class LFsim
                 Using gr As Graphics = PictureBox1.CreateGraphics()
 
                     Using myFont2 As New System.Drawing.Font("Arial", 6)
-                        gr.DrawLine(myPen2, xfact, screenHeight - yfact, bar_width * maxfreq, screenHeight - yfact)
+                        gr.DrawLine(myPen2, xfact, screenHeight - yfact, bar_width * last_class, screenHeight - yfact)
                         gr.DrawLine(myPen2, xfact, screenHeight - yfact, xfact, yfact)
-                        gr.DrawString("Population size=" & CStr(low_length), myFont2, smallBlackBrush, xfact + 5, yfact / 2.5)
-                        For index = 5 To maxfreq - 1 Step 5
+                        gr.DrawString("Population size=" & CStr(fish_count), myFont2, smallBlackBrush, xfact + 5, yfact / 2.5)
+                        For index = 5 To last_class - 1 Step 5
                             box_left = index * bar_width - bar_width + xfact 'LEFT CORNER OF BOX
                             If index / 5 = Int(index / 5) Then
                                 font_size = 10
