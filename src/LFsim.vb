@@ -245,7 +245,7 @@ Public Class LFsim
     Private Sub histo(ByVal lf, ByVal nclasses)
 
         Dim index, fish_count, highest_count, last_class As Integer
-        Dim xfact, yfact, yscale, value, value1, box_left As Single
+        Dim xfact, yfact, yscale, value, box_left As Single
         Dim bar_width As Single
         Dim font_size As Integer
         Dim screenWidth, screenHeight As Single
@@ -278,13 +278,11 @@ Public Class LFsim
             smoothtag = last_class
         End If
 
-        value1 = last_class
         ' Leaves 10% headroom. With the 417-pixel box, xfact is 20.85, and a last class of 100
         ' gives bars about 3.6 pixels wide.
-        bar_width = (screenWidth - xfact) / (value1 * 1.1)
+        bar_width = (screenWidth - xfact) / (last_class * 1.1)
 
-        value1 = highest_count
-        yscale = (screenHeight - yfact) / (value1 * 1.1)
+        yscale = (screenHeight - yfact) / (highest_count * 1.1)
 
         'ZERO OUT SCREEN
         Using blackBrush As New System.Drawing.SolidBrush(Color.Black)
@@ -302,7 +300,7 @@ Public Class LFsim
                                 For index = 1 To last_class
                                     If (lf(index) > 0) Then
                                         box_left = index * bar_width - bar_width + xfact 'LEFT CORNER OF BOX
-                                        value = CSng(lf(index)) * yscale ' HEIGHT OF BOX
+                                        value = lf(index) * yscale ' HEIGHT OF BOX
                                         gr.FillRectangle(myBrush, New Rectangle(box_left, screenHeight - value - yfact, bar_width, value))
                                     End If
                                 Next index
